@@ -779,7 +779,7 @@ Public Class Form1
         Dim S, colindex As Integer
         ' Counts selected cells only. In row or column selection mode this includes every cell of
         ' the chosen rows or columns, so text columns join the sum.
-        S = DataGridView1.GetCellCount(DataGridViewElementStates.Selected) ' 計算被選取的項目個數。
+        S = DataGridView1.SelectedCells.Count ' 計算被選取的項目個數。
 
         double1 = 0 'the start value on a sum
         str = ""

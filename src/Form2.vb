@@ -306,16 +306,15 @@ Public Class Form2
         Dim indexer As Integer
         Dim rowIndex As Integer = 0
         Dim colIndex As Integer = 0
-        SelectedCount = Me.DataGridView1.GetCellCount _
-                (DataGridViewElementStates.Selected)
+        SelectedCount = Me.DataGridView1.SelectedCells.Count
         Dim ValueSum As Double
         Dim ValueToolTip As String
         ValueSum = 0
         ValueToolTip = ""
 
-        ' GetCellCount(Selected) gives the same count as SelectedCells.Count. The order of the
-        ' selected cells doesn't matter because only their sum is kept, for example 100 + 250 + an
-        ' empty cell gives 350.
+        ' SelectedCells also holds the cells of whole selected rows or columns, which Mono's
+        ' GetCellCount(Selected) leaves out. The order of the selected cells doesn't matter
+        ' because only their sum is kept, for example 100 + 250 + an empty cell gives 350.
         For indexer = 0 To SelectedCount - 1
             rowIndex = Me.DataGridView1.SelectedCells(indexer).RowIndex
             colIndex = Me.DataGridView1.SelectedCells(indexer).ColumnIndex
