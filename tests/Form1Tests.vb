@@ -197,12 +197,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub ButtonsOpenTheOtherForms()
         Dim f = Open(Of Form1)()
-        Press(f, "Button6")
-        Assert.True(OpenForm(Of Form2)().Visible)
-        Press(f, "Button17")
-        Assert.True(OpenForm(Of Form3)().Visible)
-        Press(f, "Button20")
-        Assert.True(OpenForm(Of Form4)().Visible)
+        AssertOpens(f, "Button6", GetType(Form2))
+        AssertOpens(f, "Button17", GetType(Form3))
+        AssertOpens(f, "Button20", GetType(Form4))
     End Sub
 
     <Theory>

@@ -43,12 +43,7 @@ Public Class Form2Tests
     <Fact>
     Public Sub HideBoxesHideAndShowTheirColumns()
         Dim f = Open(Of Form2)()
-        For Each name In {"生日", "地址", "電話一", "電話二", "大哥大", "尺碼", "會員編號", "會員"}
-            ClickBox(f, name)
-            Assert.False(Grid(f).Columns(name).Visible, name)
-            ClickBox(f, name)
-            Assert.True(Grid(f).Columns(name).Visible, name)
-        Next
+        AssertBoxesHideTheirColumns(f)
     End Sub
 
     <Fact>
@@ -75,11 +70,8 @@ Public Class Form2Tests
     <Fact>
     Public Sub ButtonsOpenTheOtherForms()
         Dim f = Open(Of Form2)()
-        Press(f, "Button1")
-        Assert.True(OpenForm(Of Form1)().Visible)
-        Press(f, "Button6")
-        Assert.True(OpenForm(Of Form3)().Visible)
-        Press(f, "Button20")
-        Assert.True(OpenForm(Of Form4)().Visible)
+        AssertOpens(f, "Button1", GetType(Form1))
+        AssertOpens(f, "Button6", GetType(Form3))
+        AssertOpens(f, "Button20", GetType(Form4))
     End Sub
 End Class

@@ -53,12 +53,7 @@ Public Class Form3Tests
     <Fact>
     Public Sub HideBoxesHideAndShowTheirColumns()
         Dim f = Search("Button4", "交易編號", "1", "3", "交易編號")
-        For Each name In {"生日", "地址", "電話一", "電話二", "大哥大", "尺碼", "會員編號", "會員"}
-            ClickBox(f, name)
-            Assert.False(Grid(f).Columns(name).Visible, name)
-            ClickBox(f, name)
-            Assert.True(Grid(f).Columns(name).Visible, name)
-        Next
+        AssertBoxesHideTheirColumns(f)
         Ctl(Of CheckBox)(f, "基本編號").Checked = True
         Assert.False(Grid(f).Columns("基本編號").Visible)
         Ctl(Of CheckBox)(f, "基本編號").Checked = False
@@ -102,11 +97,8 @@ Public Class Form3Tests
     <Fact>
     Public Sub ButtonsOpenTheOtherForms()
         Dim f = Open(Of Form3)()
-        Press(f, "Button2")
-        Assert.True(OpenForm(Of Form1)().Visible)
-        Press(f, "Button3")
-        Assert.True(OpenForm(Of Form2)().Visible)
-        Press(f, "Button20")
-        Assert.True(OpenForm(Of Form4)().Visible)
+        AssertOpens(f, "Button2", GetType(Form1))
+        AssertOpens(f, "Button3", GetType(Form2))
+        AssertOpens(f, "Button20", GetType(Form4))
     End Sub
 End Class

@@ -145,12 +145,7 @@ Public Class Form4Tests
     <Fact>
     Public Sub HideBoxesHideAndShowTheirColumns()
         Dim f = Open(Of Form4)()
-        For Each name In {"生日", "地址", "電話一", "電話二", "大哥大", "尺碼", "會員編號", "會員"}
-            ClickBox(f, name)
-            Assert.False(Grid(f).Columns(name).Visible, name)
-            ClickBox(f, name)
-            Assert.True(Grid(f).Columns(name).Visible, name)
-        Next
+        AssertBoxesHideTheirColumns(f)
         Ctl(Of CheckBox)(f, "基本編號").Checked = True
         Assert.False(Grid(f).Columns("編號").Visible)
         Ctl(Of CheckBox)(f, "基本編號").Checked = False
@@ -169,11 +164,8 @@ Public Class Form4Tests
     <Fact>
     Public Sub ButtonsOpenTheOtherForms()
         Dim f = Open(Of Form4)()
-        Press(f, "Button6")
-        Assert.True(OpenForm(Of Form2)().Visible)
-        Press(f, "Button17")
-        Assert.True(OpenForm(Of Form3)().Visible)
-        Press(f, "Button14")
-        Assert.True(OpenForm(Of Form1)().Visible)
+        AssertOpens(f, "Button6", GetType(Form2))
+        AssertOpens(f, "Button17", GetType(Form3))
+        AssertOpens(f, "Button14", GetType(Form1))
     End Sub
 End Class

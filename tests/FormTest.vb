@@ -133,12 +133,23 @@ Public MustInherit Class FormTest
     ''' <summary>The grid's values of one column, top to bottom, without the new-row line.</summary>
     Protected Shared Function Column(ByVal form As Form, ByVal name As String) As List(Of String)
         Return Grid(form).Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).
-            Select(Function(r) CStr(r.Cells(name).Value.ToString())).ToList()
+            Select(Function(r) r.Cells(name).Value.ToString()).ToList()
     End Function
 
-    Protected Shared Function OpenForm(Of T As Form)() As T
-        Return Application.OpenForms.OfType(Of T)().SingleOrDefault()
-    End Function
+    ''' <summary>Clicking each of these boxes hides the grid column of its name, clicking again shows it.</summary>
+    Protected Shared Sub AssertBoxesHideTheirColumns(ByVal form As Form)
+        For Each name In {"生日", "地址", "電話一", "電話二", "大哥大", "尺碼", "會員編號", "會員"}
+            ClickBox(form, name)
+            Assert.False(Grid(form).Columns(name).Visible, name)
+            ClickBox(form, name)
+            Assert.True(Grid(form).Columns(name).Visible, name)
+        Next
+    End Sub
+
+    Protected Sub AssertOpens(ByVal form As Form, ByVal button As String, ByVal target As Type)
+        Press(form, button)
+        Assert.True(Application.OpenForms.Cast(Of Form)().Single(Function(o) o.GetType() Is target).Visible)
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
