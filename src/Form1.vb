@@ -7,7 +7,8 @@ Imports System.Data.OleDb
 Public Class Form1
     ''' <summary>
     ''' bs is shared by the searches, detail boxes, navigator and every batch loop. Whatever table
-    ''' it points at is what the batch operations act on.
+    ''' it points at is what the batch operations act on. Handlers move it to its first row before
+    ''' pointing it at a new table: under Mono a position past the new table's end throws "list position".
     ''' </summary>
     Dim bs As New BindingSource
     Dim bn As BindingNavigator
@@ -210,6 +211,7 @@ Public Class Form1
             DataGridView1.RowsDefaultCellStyle.BackColor = Color.AliceBlue
             DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Ivory
             DataGridView1.CellBorderStyle = DataGridViewCellBorderStyle.Raised
+            bs.MoveFirst()
             bs.DataSource = ds.Tables("名稱")
             BindingNavigator1.BindingSource = bs
 
@@ -267,6 +269,7 @@ Public Class Form1
             DataGridView1.RowsDefaultCellStyle.BackColor = Color.AliceBlue
             DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Ivory
             DataGridView1.CellBorderStyle = DataGridViewCellBorderStyle.Raised
+            bs.MoveFirst()
             bs.DataSource = ds.Tables("名稱")
             BindingNavigator1.BindingSource = bs
 
@@ -334,6 +337,7 @@ Public Class Form1
             DataGridView1.RowsDefaultCellStyle.BackColor = Color.AliceBlue
             DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Ivory
             DataGridView1.CellBorderStyle = DataGridViewCellBorderStyle.Raised
+            bs.MoveFirst()
             bs.DataSource = ds.Tables("名稱")
             BindingNavigator1.BindingSource = bs
 
@@ -597,6 +601,7 @@ Public Class Form1
             DataGridView1.Columns.Item("金額").DefaultCellStyle.Format = "c"
 
 
+            bs.MoveFirst()
             bs.DataSource = ds.Tables("sheet1")
             BindingNavigator1.BindingSource = bs
             DataGridView1.AutoResizeColumns()
@@ -671,6 +676,7 @@ Public Class Form1
             DataGridView1.Columns.Item("金額").DefaultCellStyle.Format = "c"
 
 
+            bs.MoveFirst()
             bs.DataSource = ds.Tables("sheet1")
             ' A control property can hold only one binding, and adding a second Text binding
             ' throws ArgumentException. So the bindings made in LoadData are removed before they

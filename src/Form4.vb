@@ -3,7 +3,8 @@ Imports System.Data.OleDb
 Public Class Form4
     ''' <summary>
     ''' Every binding, navigation step and batch loop in this form works through bs, not through
-    ''' BindingSource1.
+    ''' BindingSource1. Handlers move it to its first row before pointing it at a new table: under
+    ''' Mono a position past the new table's end throws "list position".
     ''' </summary>
     Dim bs As New BindingSource
     Dim bn As BindingNavigator
@@ -135,6 +136,7 @@ Public Class Form4
             DataAdapter.Fill(DataSet, "名稱")
             '資料連繫到 Datagridview
             DataGridView1.DataSource = DataSet.Tables("名稱")
+            bs.MoveFirst()
             bs.DataSource = DataSet.Tables("名稱")
 
             BindingNavigator1.BindingSource = bs
@@ -282,6 +284,7 @@ Public Class Form4
             DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Ivory
             DataGridView1.CellBorderStyle = DataGridViewCellBorderStyle.Raised
 
+            bs.MoveFirst()
             bs.DataSource = DataSet.Tables("名稱")
 
             BindingNavigator1.BindingSource = bs
@@ -341,6 +344,7 @@ Public Class Form4
             DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Ivory
             DataGridView1.CellBorderStyle = DataGridViewCellBorderStyle.Raised
 
+            bs.MoveFirst()
             bs.DataSource = DataSet.Tables("名稱")
 
             BindingNavigator1.BindingSource = bs
@@ -415,6 +419,7 @@ Public Class Form4
             DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Ivory
             DataGridView1.CellBorderStyle = DataGridViewCellBorderStyle.Raised
 
+            bs.MoveFirst()
             bs.DataSource = DataSet.Tables("名稱")
 
             BindingNavigator1.BindingSource = bs
@@ -700,6 +705,7 @@ Public Class Form4
             DataGridView1.DataSource = DataSet.Tables("名稱")
             ' Unlike the range search, keyword search also rebinds bs. After it, the navigator,
             ' text boxes and batch buttons work only on the matching rows.
+            bs.MoveFirst()
             bs.DataSource = DataSet.Tables("名稱")
             BindingNavigator1.BindingSource = bs
 

@@ -67,10 +67,12 @@ Public Class Form1Tests
     <Fact>
     Public Sub DeleteRemovesTheRowOfTextBox1()
         Dim f = Open(Of Form1)()
-        Press(f, "Button4")
-        Press(f, "Button8")
-        Assert.Equal({"1", "3"}, Rows(MainDb, "select 編號 from sheet1 order by 編號"))
-        Assert.Equal({"3", "1"}, Column(f, "編號"))
+        Press(f, "Button5")
+        Assert.Equal({"刪除成功,請按載入資料更新資料庫|delete from sheet1 where 編號=?"}, Press(f, "Button8"))
+        Assert.Equal({"2", "3"}, Rows(MainDb, "select 編號 from sheet1 order by 編號"))
+        Assert.Equal({"3", "2"}, Column(f, "編號"))
+        Press(f, "Button2")
+        Assert.Equal("3", Text(f, "TextBox1"))
     End Sub
 
     <Fact>
@@ -128,9 +130,11 @@ Public Class Form1Tests
     <InlineData("沒有", "")>
     Public Sub KeywordSearchMatchesNameDateIdAmountOrKind(ByVal keyword As String, ByVal found As String)
         Dim f = Open(Of Form1)()
+        Press(f, "Button5")
         SetText(f, "keyword", keyword)
-        Press(f, "Button13")
+        Assert.Empty(Press(f, "Button13"))
         Assert.Equal(found, String.Join(",", Column(f, "編號")))
+        If found <> "" Then Assert.Equal(found.Split(","c)(0), Text(f, "TextBox1"))
         Assert.Equal(found.Split(","c).Where(Function(s) s <> "").Count(), Ctl(Of BindingNavigator)(f, "BindingNavigator1").BindingSource.Count)
     End Sub
 

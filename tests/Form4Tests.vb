@@ -60,10 +60,12 @@ Public Class Form4Tests
     <Fact>
     Public Sub DeleteRemovesTheRowOfTheFirstNumberBox()
         Dim f = Open(Of Form4)()
-        Press(f, "Button4")
-        Press(f, "Button8")
-        Assert.Equal({"1", "3"}, Rows(MainDb, "select 編號 from 名稱 order by 編號"))
-        Assert.Equal({"3", "1"}, Column(f, "編號"))
+        Press(f, "Button5")
+        Assert.Equal({"刪除成功,請按載入資料更新資料庫|delete from 名稱 where 編號=?"}, Press(f, "Button8"))
+        Assert.Equal({"2", "3"}, Rows(MainDb, "select 編號 from 名稱 order by 編號"))
+        Assert.Equal({"3", "2"}, Column(f, "編號"))
+        Press(f, "Button2")
+        Assert.Equal("3", Text(f, "編號1"))
     End Sub
 
     <Fact>
@@ -117,6 +119,7 @@ Public Class Form4Tests
     <InlineData("", "3,2,1")>
     Public Sub KeywordSearchOverTheTextColumnsRebindsBs(ByVal keyword As String, ByVal found As String)
         Dim f = Open(Of Form4)()
+        Press(f, "Button5")
         SetText(f, "keyword", keyword)
         Assert.Empty(Press(f, "Button13"))
         Assert.Equal(found, String.Join(",", Column(f, "編號")))
