@@ -255,6 +255,7 @@ Public Class Form4
             Dim command As New OleDbCommand(selectSql, connection)
             AddInsertParameters(command)
             Dim dataReader As OleDbDataReader = command.ExecuteReader()
+            dataReader.Close()
             Dim DataAdapter As OleDbDataAdapter = Nothing
             Dim DataSet As DataSet = Nothing
 
@@ -292,6 +293,7 @@ Public Class Form4
         Catch ex As Exception
             MessageBox.Show("錯誤訊息:" + ex.Message, "例外產生")
         Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
     End Sub
@@ -316,6 +318,7 @@ Public Class Form4
             ' in the grid.
             command.Parameters.AddWithValue("?", 編號1.Text.ToString)
             Dim dataReader As OleDbDataReader = command.ExecuteReader()
+            dataReader.Close()
             Dim DataAdapter As OleDbDataAdapter = Nothing
             Dim DataSet As DataSet = Nothing
 
@@ -352,6 +355,7 @@ Public Class Form4
         Catch ex As Exception
             MessageBox.Show("錯誤訊息:" + ex.Message, "例外產生")
         Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
     End Sub
 
@@ -391,6 +395,7 @@ Public Class Form4
             ' typed in the other 2 boxes.
             AddUpdateParameters(command)
             Dim dataReader As OleDbDataReader = command.ExecuteReader()
+            dataReader.Close()
             Dim DataAdapter As OleDbDataAdapter = Nothing
             Dim DataSet As DataSet = Nothing
 
@@ -427,6 +432,7 @@ Public Class Form4
         Catch ex As Exception
             MessageBox.Show("錯誤訊息:" + ex.Message, "例外產生")
         Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
     End Sub
 
@@ -521,6 +527,7 @@ Public Class Form4
                 Dim command As New OleDbCommand(selectSql, connection)
                 AddInsertParameters(command)
                 Dim dataReader As OleDbDataReader = command.ExecuteReader()
+                dataReader.Close()
 
                 ' Moving only while i is below the count leaves the last pass on the last row.
                 ' Each move makes the bound text boxes, and through their TextChanged handlers the
@@ -537,6 +544,7 @@ Public Class Form4
         Catch ex As Exception
             MessageBox.Show("錯誤訊息:" + ex.Message, "例外產生")
         Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
     End Sub
@@ -581,6 +589,7 @@ Public Class Form4
                 Dim command As New OleDbCommand(selectSql, connection)
                 command.Parameters.AddWithValue("?", 編號1.Text.ToString)
                 Dim dataReader As OleDbDataReader = command.ExecuteReader()
+                dataReader.Close()
 
                 If i < intbsrows Then
                     bs.MoveNext()
@@ -594,6 +603,7 @@ Public Class Form4
         Catch ex As Exception
             MessageBox.Show("錯誤訊息:" + ex.Message, "例外產生")
         Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
     End Sub
 
@@ -632,6 +642,7 @@ Public Class Form4
                 ' written with its values as edited in the grid.
                 AddUpdateParameters(command)
                 Dim dataReader As OleDbDataReader = command.ExecuteReader()
+                dataReader.Close()
 
                 If i < intbsrows Then
                     bs.MoveNext()
@@ -645,6 +656,7 @@ Public Class Form4
         Catch ex As Exception
             MessageBox.Show("錯誤訊息:" + ex.Message, "例外產生")
         Finally
+            If connection IsNot Nothing Then connection.Close()
         End Try
 
     End Sub

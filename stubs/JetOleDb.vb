@@ -93,15 +93,33 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Function ExecuteReader() As OleDbDataReader
-            Return New OleDbDataReader(ToSqlite().ExecuteReader())
+            Dim command As SqliteCommand = ToSqlite()
+            Return New OleDbDataReader(command.ExecuteReader(), command)
+        End Function
+
+        Public Function ExecuteScalar() As Object
+            Using command As SqliteCommand = ToSqlite()
+                Return command.ExecuteScalar()
+            End Using
         End Function
     End Class
 
     Public Class OleDbDataReader
         Friend ReadOnly Reader As SqliteDataReader
+        Private ReadOnly command As SqliteCommand
 
-        Friend Sub New(ByVal reader As SqliteDataReader)
+        Friend Sub New(ByVal reader As SqliteDataReader, ByVal command As SqliteCommand)
             Me.Reader = reader
+            Me.command = command
+        End Sub
+
+        ''' <summary>
+        ''' Releases the SQLite statement too: while a statement is left, SQLite keeps the file
+        ''' open past the connection's Close.
+        ''' </summary>
+        Public Sub Close()
+            Reader.Close()
+            command.Dispose()
         End Sub
     End Class
 
@@ -113,13 +131,13 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Function Fill(ByVal dataSet As DataSet, ByVal srcTable As String) As Integer
-            Using adapter As New SqliteDataAdapter(SelectCommand.ToSqlite())
+            Using command As SqliteCommand = SelectCommand.ToSqlite(), adapter As New SqliteDataAdapter(command)
                 Return adapter.Fill(dataSet, srcTable)
             End Using
         End Function
 
         ''' <summary>
-        ''' Each Fill makes and releases its own SQLite adapter, so nothing is held here.
+        ''' Each Fill makes and releases its own SQLite command and adapter, so nothing is held here.
         ''' </summary>
         Public Sub Dispose()
         End Sub

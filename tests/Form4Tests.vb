@@ -47,6 +47,7 @@ Public Class Form4Tests
         Assert.Equal("新增成功,請按載入資料更新資料庫", Assert.Single(Press(f, "Button7")).Split("|"c)(0))
         Assert.Equal({"4|林一|E555|20000404|花蓮|031|032|0944|XL|V04|否"}, Rows(MainDb, "select * from 名稱 where 編號=4"))
         Assert.Equal({"4", "3", "2", "1"}, Column(f, "編號"))
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -55,6 +56,7 @@ Public Class Form4Tests
         SetText(f, "編號1", "4", "姓名1", "李大華")
         Assert.Equal({"|姓名重覆,資料庫裡巳經有相同的姓名:   李大華   請重新輸入"}, Press(f, "Button7"))
         Assert.Equal(3, Rows(MainDb, "select * from 名稱").Count)
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -66,6 +68,7 @@ Public Class Form4Tests
         Assert.Equal({"3", "2"}, Column(f, "編號"))
         Press(f, "Button2")
         Assert.Equal("3", Text(f, "編號1"))
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -75,6 +78,7 @@ Public Class Form4Tests
         Press(f, "Button9")
         Assert.Equal({"1|王小明|A123|19800101|台北市|021|022|0911|M|V01|是", "2|李大華|B456|19900202|台中市|041|042|0922|L|V02|否",
                       "3|陳美美|C789|19700303|屏東|071|072|0933|S|V03|否"}, Rows(MainDb, "select * from 名稱 order by 編號"))
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -83,6 +87,7 @@ Public Class Form4Tests
         Exec(MainDb, "delete from 名稱")
         Assert.Equal({"整批新增結果|共增加3筆資料"}, Press(f, "Button10"))
         Assert.Equal({"1|王小明", "2|李大華", "3|陳美"}, Rows(MainDb, "select 編號, 姓名 from 名稱 order by 編號"))
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -91,6 +96,7 @@ Public Class Form4Tests
         Exec(MainDb, "delete from 名稱 where 編號<>2")
         Assert.Equal({"|姓名重覆,資料庫裡巳經有相同的姓名:   李大華   請重新輸入", "整批新增結果|共增加1筆資料"}, Press(f, "Button10"))
         Assert.Equal({"2|李大華", "3|陳美"}, Rows(MainDb, "select 編號, 姓名 from 名稱 order by 編號"))
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Theory>
@@ -101,6 +107,7 @@ Public Class Form4Tests
         Dim f = Open(Of Form4)()
         Assert.StartsWith(message, Assert.Single(Press(f, "Button11", password)))
         Assert.Equal(left, Rows(MainDb, "select * from 名稱").Count)
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -110,6 +117,7 @@ Public Class Form4Tests
         Grid(f).Rows(2).Cells("尺碼").Value = "XS"
         Assert.Equal({"整批更新結果|共更新3筆資料"}, Press(f, "Button12"))
         Assert.Equal({"1|王小明|XS|台北市", "2|李大華|L|台南市", "3|陳美|S|高雄市"}, Rows(MainDb, "select 編號, 姓名, 尺碼, 地址 from 名稱 order by 編號"))
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Theory>

@@ -68,6 +68,12 @@ Public MustInherit Class FormTest
         Return result
     End Function
 
+    ''' <summary>How many files this process holds open on the database file.</summary>
+    Protected Shared Function OpenHandles(ByVal db As String) As Integer
+        Dim full As String = Path.GetFullPath(db)
+        Return Directory.GetFiles("/proc/self/fd").Count(Function(fd) Mono.Unix.UnixPath.TryReadLink(fd) = full)
+    End Function
+
     ''' <summary>
     ''' Runs the action while a timer answers each modal dialog: a message box is recorded and
     ''' closed, an input box gets the next of the inputs and OK.
