@@ -42,11 +42,12 @@ Public Class Form3
                 strMsg = strMsg & rowSelected.Field(Of Object)("電話一") & vbTab
                 strMsg = strMsg & rowSelected.Field(Of Object)("電話二") & vbTab
                 strMsg = strMsg & rowSelected.Field(Of Object)("大哥大") & vbTab
-                strMsg = strMsg & rowSelected.Field(Of Object)("電話一") & vbTab
+                strMsg = strMsg & rowSelected.Field(Of Object)("會員") & vbTab
                 strMsg = strMsg & rowSelected.Field(Of Object)("尺碼") & vbTab
                 strMsg = strMsg & rowSelected.Field(Of Object)("會員編號") & vbTab
                 strMsg = strMsg & rowSelected.Field(Of Object)("地址") & vbCrLf
             Next
+            TextBox1.Text = strMsg
             DataGridView1.AutoResizeColumns()
             DataGridView1.RowsDefaultCellStyle.BackColor = Color.AliceBlue
             DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Ivory
