@@ -114,6 +114,8 @@ Public Class Form1
             da.Fill(ds, "sheet1")
             DataGridView1.DataSource = ds.Tables("sheet1")
             DataGridView1.Columns.Item("金額").DefaultCellStyle.Format = "C"
+            bs.MoveFirst()
+            bs.DataSource = ds.Tables("sheet1")
             DataGridView1.AutoResizeColumns()
 
             DataGridView1.RowsDefaultCellStyle.BackColor = Color.AliceBlue
@@ -186,6 +188,7 @@ Public Class Form1
             SqlCmd.Parameters.AddWithValue("?", TextBx10.Text.ToString())
             SqlCmd.Parameters.AddWithValue("?", TextBx11.Text.ToString())
             dr1 = SqlCmd.ExecuteReader
+            dr1.Close()
 
             adp = Nothing
             ds = Nothing
@@ -219,6 +222,7 @@ Public Class Form1
         Catch ex As Exception
             MessageBox.Show("錯誤訊息:" & ex.Message, "例外產生")
         Finally
+            conn.Close()
 
 
         End Try
@@ -244,6 +248,7 @@ Public Class Form1
             Dim SqlCmd As New OleDbCommand(sq, conn)
             SqlCmd.Parameters.AddWithValue("?", Val(TextBox1.Text.ToString()))
             dr1 = SqlCmd.ExecuteReader
+            dr1.Close()
 
             adp = Nothing
             ds = Nothing
@@ -277,6 +282,7 @@ Public Class Form1
         Catch ex As Exception
             MessageBox.Show("錯誤訊息:" & ex.Message, "例外產生")
         Finally
+            conn.Close()
 
 
         End Try
@@ -312,6 +318,7 @@ Public Class Form1
             ' changed by an update.
             SqlCmd.Parameters.AddWithValue("?", Val(TextBox1.Text.ToString()))
             dr1 = SqlCmd.ExecuteReader
+            dr1.Close()
 
             adp = Nothing
             ds = Nothing
@@ -345,6 +352,7 @@ Public Class Form1
         Catch ex As Exception
             MessageBox.Show("錯誤訊息:" & ex.Message, "例外產生")
         Finally
+            conn.Close()
 
 
         End Try
@@ -371,10 +379,11 @@ Public Class Form1
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
 
+        Dim conn As OleDbConnection = Nothing
         Try
             Dim adp As OleDbDataAdapter = Nothing
             Dim connstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\便當\上慶客戶.mdb"
-            Dim conn As New OleDbConnection(connstring)
+            conn = New OleDbConnection(connstring)
 
             conn.Open()
 
@@ -402,6 +411,7 @@ Public Class Form1
                 SqlCmd.Parameters.AddWithValue("?", TextBx10.Text.ToString())
                 SqlCmd.Parameters.AddWithValue("?", TextBx11.Text.ToString())
                 dr1 = SqlCmd.ExecuteReader
+                dr1.Close()
                 ' MoveNext is skipped on the last pass, so the form is left showing the final
                 ' record.
                 If (i < a) Then
@@ -418,6 +428,7 @@ Public Class Form1
             MessageBox.Show("錯誤訊息:" & ex.Message, "例外產生")
         Finally
             '釋放資源
+            If conn IsNot Nothing Then conn.Close()
         End Try
 
 
@@ -426,11 +437,12 @@ Public Class Form1
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
 
 
+        Dim conn As OleDbConnection = Nothing
         Try
 
             Dim adp As OleDbDataAdapter = Nothing
             Dim connstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\便當\上慶客戶.mdb"
-            Dim conn As New OleDbConnection(connstring)
+            conn = New OleDbConnection(connstring)
 
 
 
@@ -468,6 +480,7 @@ Public Class Form1
                     ' becomes 0.
                     SqlCmd.Parameters.AddWithValue("?", Val(TextBox1.Text.ToString()))
                     dr1 = SqlCmd.ExecuteReader
+                    dr1.Close()
                     If (i < a) Then
                         bs.MoveNext()
                     Else
@@ -482,6 +495,7 @@ Public Class Form1
             MessageBox.Show("錯誤訊息:" & ex.Message, "例外產生")
         Finally
             '釋放資源
+            If conn IsNot Nothing Then conn.Close()
         End Try
         '整批刪除資料庫
 
@@ -489,9 +503,10 @@ Public Class Form1
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
 
+        Dim conn As OleDbConnection = Nothing
         Try
             Dim connstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\便當\上慶客戶.mdb"
-            Dim conn As New OleDbConnection(connstring)
+            conn = New OleDbConnection(connstring)
             conn.Open()
             Dim i As Integer
             Dim a As Integer
@@ -518,6 +533,7 @@ Public Class Form1
                 ' because its placeholder sits in the WHERE clause, after the six SET values.
                 SqlCmd.Parameters.AddWithValue("?", Val(TextBox1.Text.ToString()))
                 dr1 = SqlCmd.ExecuteReader
+                dr1.Close()
 
                 If (i < a) Then            'this loops ensures that the user gets to the last record.
                     bs.MoveNext()
@@ -531,6 +547,7 @@ Public Class Form1
             MessageBox.Show("錯誤訊息:" & ex.Message, "例外產生")
         Finally
             '釋放資源
+            If conn IsNot Nothing Then conn.Close()
         End Try
     End Sub
 
@@ -762,6 +779,9 @@ Public Class Form1
             DataGridView1.DataSource = ds.Tables("sheet1")
             DataGridView1.Columns.Item("金額").DefaultCellStyle.Format = "c"
 
+            bs.MoveFirst()
+            bs.DataSource = ds.Tables("sheet1")
+            BindingNavigator1.BindingSource = bs
             DataGridView1.AutoResizeColumns()
             DataGridView1.RowsDefaultCellStyle.BackColor = Color.AliceBlue '設定單數行的色彩
             DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Ivory '雙數行色彩
@@ -784,7 +804,7 @@ Public Class Form1
         Dim str As String
         Dim S, colindex As Integer
         ' Counts selected cells only. In row or column selection mode this includes every cell of
-        ' the chosen rows or columns, so text columns join the sum.
+        ' the chosen rows or columns, so text cells are listed too.
         S = DataGridView1.SelectedCells.Count ' 計算被選取的項目個數。
 
         double1 = 0 'the start value on a sum
@@ -796,11 +816,10 @@ Public Class Form1
             a = DataGridView1.SelectedCells(i).ColumnIndex
             If DataGridView1.SelectedCells(i).Value <> Nothing Then
                 str = str & DataGridView1.SelectedCells(i).Value.ToString + vbNewLine
-                ' The cell value is added through VB late-bound conversion. A numeric string such
-                ' as "250" adds as 250, while a name or other non-numeric text throws, and nothing
-                ' here catches it. Example: cells 100 and 250 give 350, and the message lists them
-                ' one per line.
-                double1 = double1 + DataGridView1.SelectedCells(i).Value
+                ' The cell value is added through VB late-bound conversion, so a numeric string such
+                ' as "250" adds as 250. A name or other non-numeric text is listed but not added.
+                ' Example: cells 100 and 250 give 350, and the message lists them one per line.
+                If IsNumeric(DataGridView1.SelectedCells(i).Value) Then double1 = double1 + DataGridView1.SelectedCells(i).Value
             End If
         Next
 
@@ -860,12 +879,13 @@ Public Class Form1
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
 
+        Dim conn As OleDbConnection = Nothing
         Try
             Dim adp As OleDbDataAdapter = Nothing
             ' The backup file needs a sheet1 table with the same seven columns, since both
             ' commands name them.
             Dim connstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\talreto\美蘭備份.mdb"
-            Dim conn As New OleDbConnection(connstring)
+            conn = New OleDbConnection(connstring)
             conn.Open()
 
             Dim i As Integer
@@ -874,7 +894,8 @@ Public Class Form1
             Dim dr1a As OleDbDataReader
             a = Val(bs.Count)
             ' Two passes run over the same bs rows. The first updates matching rows in the backup
-            ' file, then the second inserts every row. Each pass restarts with MoveFirst.
+            ' file, then the second inserts the rows it does not hold yet. Each pass restarts with
+            ' MoveFirst.
             bs.MoveFirst()
             For i = 1 To a
 
@@ -890,6 +911,7 @@ Public Class Form1
                 SqlCmda.Parameters.AddWithValue("?", TextBx14.Text.ToString())
                 SqlCmda.Parameters.AddWithValue("?", Val(TextBox1.Text.ToString()))
                 dr1a = SqlCmda.ExecuteReader
+                dr1a.Close()
 
                 If (i < a) Then            'this loops ensures that the user gets to the last record.
                     bs.MoveNext()
@@ -901,6 +923,7 @@ Public Class Form1
 
             Dim j As Integer
             Dim b As Integer
+            Dim c As Integer
             Dim sq As String
             Dim dr1 As OleDbDataReader
             ' The count is read again from bs. It is the same as a, since nothing in the first
@@ -919,7 +942,14 @@ Public Class Form1
                 SqlCmd.Parameters.AddWithValue("?", TextBx9.Text.ToString())
                 SqlCmd.Parameters.AddWithValue("?", TextBx10.Text.ToString())
                 SqlCmd.Parameters.AddWithValue("?", TextBx11.Text.ToString())
-                dr1 = SqlCmd.ExecuteReader
+                ' A row that the first pass updated is there already and is not added again.
+                Dim SqlCmdb As New OleDbCommand("select count(*) from sheet1 where 編號=?", conn)
+                SqlCmdb.Parameters.AddWithValue("?", Val(TextBox1.Text.ToString()))
+                If SqlCmdb.ExecuteScalar() = 0 Then
+                    dr1 = SqlCmd.ExecuteReader
+                    dr1.Close()
+                    c = c + 1
+                End If
                 If (j < b) Then
                     bs.MoveNext()
                 Else
@@ -928,13 +958,14 @@ Public Class Form1
             Next
 
 
-            MessageBox.Show("共增加" & b & "筆資料", "整批新增結果")
+            MessageBox.Show("共增加" & c & "筆資料", "整批新增結果")
 
         Catch ex As Exception
             '錯誤訊息視窗處理
             MessageBox.Show("錯誤訊息:" & ex.Message, "例外產生")
         Finally
             '釋放資源
+            If conn IsNot Nothing Then conn.Close()
         End Try
 
     End Sub
@@ -942,11 +973,12 @@ Public Class Form1
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
 
+        Dim conn As OleDbConnection = Nothing
         Try
             Dim adp As OleDbDataAdapter = Nothing
             ' Same as Button18 except for the drive of the backup file.
             Dim connstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=d:\talreto\美蘭備份.mdb"
-            Dim conn As New OleDbConnection(connstring)
+            conn = New OleDbConnection(connstring)
             conn.Open()
 
             Dim i As Integer
@@ -969,6 +1001,7 @@ Public Class Form1
                 SqlCmda.Parameters.AddWithValue("?", TextBx14.Text.ToString())
                 SqlCmda.Parameters.AddWithValue("?", Val(TextBox1.Text.ToString()))
                 dr1a = SqlCmda.ExecuteReader
+                dr1a.Close()
 
                 If (i < a) Then            'this loops ensures that the user gets to the last record.
                     bs.MoveNext()
@@ -980,6 +1013,7 @@ Public Class Form1
 
             Dim j As Integer
             Dim b As Integer
+            Dim c As Integer
             Dim sq As String
             Dim dr1 As OleDbDataReader
             b = Val(bs.Count)
@@ -996,20 +1030,28 @@ Public Class Form1
                 SqlCmd.Parameters.AddWithValue("?", TextBx9.Text.ToString())
                 SqlCmd.Parameters.AddWithValue("?", TextBx10.Text.ToString())
                 SqlCmd.Parameters.AddWithValue("?", TextBx11.Text.ToString())
-                dr1 = SqlCmd.ExecuteReader
+                ' A row that the first pass updated is there already and is not added again.
+                Dim SqlCmdb As New OleDbCommand("select count(*) from sheet1 where 編號=?", conn)
+                SqlCmdb.Parameters.AddWithValue("?", Val(TextBox1.Text.ToString()))
+                If SqlCmdb.ExecuteScalar() = 0 Then
+                    dr1 = SqlCmd.ExecuteReader
+                    dr1.Close()
+                    c = c + 1
+                End If
                 If (j < b) Then
                     bs.MoveNext()
                 Else
                     TextBox1.Focus()
                 End If
             Next
-            MessageBox.Show("共增加" & b & "筆資料", "整批新增結果")
+            MessageBox.Show("共增加" & c & "筆資料", "整批新增結果")
 
         Catch ex As Exception
             '錯誤訊息視窗處理
             MessageBox.Show("錯誤訊息:" & ex.Message, "例外產生")
         Finally
             '釋放資源
+            If conn IsNot Nothing Then conn.Close()
         End Try
 
 

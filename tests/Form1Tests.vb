@@ -35,6 +35,7 @@ Public Class Form1Tests
         Ctl(Of RadioButton)(f, "RadioButton1").Checked = True
         Press(f, "Button1")
         Assert.Equal({"1", "2", "3", "4"}, Column(f, "編號"))
+        Assert.Equal({"4", "1"}, {CStr(Ctl(Of BindingNavigator)(f, "BindingNavigator1").BindingSource.Count), Text(f, "TextBox1")})
         Ctl(Of RadioButton)(f, "RadioButton2").Checked = True
         Press(f, "Button1")
         Assert.Equal({"4", "3", "2", "1"}, Column(f, "編號"))
@@ -62,6 +63,7 @@ Public Class Form1Tests
         Assert.Equal({"新增成功,請按載入資料更新資料庫|insert into sheet1 (編號, 交易日期, 姓名, 身份證字號, 金額, 交易方式, 銷帳日期)values(?,?,?,?,?,?,?)"}, Press(f, "Button7"))
         Assert.Equal({"7|20260707|陳美|C789|99.5|匯款|99990909"}, Rows(MainDb, "select * from sheet1 where 編號=7"))
         Assert.Equal({"7", "3", "2", "1"}, Column(f, "編號"))
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -73,6 +75,7 @@ Public Class Form1Tests
         Assert.Equal({"3", "2"}, Column(f, "編號"))
         Press(f, "Button2")
         Assert.Equal("3", Text(f, "TextBox1"))
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -83,6 +86,7 @@ Public Class Form1Tests
         Assert.Equal({"1|20260101|王小明|A123|120|現金|20260105", "2|20260202|李大華|B456|80.5|刷卡|99990909", "3|20261212|張三|D000|300|刷卡|20261231"},
                      Rows(MainDb, "select * from sheet1 order by 編號"))
         Assert.Equal("張三", Column(f, "姓名")(0))
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -91,6 +95,7 @@ Public Class Form1Tests
         Assert.Equal({"整批新增結果|共增加3筆資料"}, Press(f, "Button10"))
         Assert.Equal({"1", "1", "2", "2", "3", "3"}, Rows(MainDb, "select 編號 from sheet1 order by 編號"))
         Assert.Equal(2, Rows(MainDb, "select * from sheet1 where 編號=2 and 姓名='李大華' and 金額=80.5").Count)
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Theory>
@@ -101,6 +106,7 @@ Public Class Form1Tests
         Dim f = Open(Of Form1)()
         Assert.StartsWith(message, Assert.Single(Press(f, "Button11", password)))
         Assert.Equal(left, Rows(MainDb, "select * from sheet1").Count)
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -120,6 +126,7 @@ Public Class Form1Tests
         Assert.Equal({"整批更新結果|共更新3筆資料"}, Press(f, "Button12"))
         Assert.Equal({"1|20260101|王小明|A123|130|現金|20260105", "2|20260202|張三|B456|80.5|刷卡|99990909", "3|20260303|王小明|A123|250|現金|99990909"},
                      Rows(MainDb, "select * from sheet1 order by 編號"))
+        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Theory>
@@ -159,6 +166,7 @@ Public Class Form1Tests
         SetText(f, "t2start", "20260101", "t2end", "20261231")
         Press(f, "Button15")
         Assert.Equal({"1"}, Column(f, "編號"))
+        Assert.Equal({"1", "1"}, {CStr(Ctl(Of BindingNavigator)(f, "BindingNavigator1").BindingSource.Count), Text(f, "TextBox1")})
         Ctl(Of RadioButton)(f, "rbnoback").Checked = True
         Press(f, "Button15")
         Assert.Equal({"3", "2"}, Column(f, "編號"))
@@ -171,10 +179,11 @@ Public Class Form1Tests
         g.ClearSelection()
         g.Rows(0).Cells("金額").Selected = True
         g.Rows(1).Cells("金額").Selected = True
+        g.Rows(1).Cells("姓名").Selected = True
         Dim message = Assert.Single(Press(f, "Button16")).Split("|"c)
         Assert.Equal("330.5", Text(f, "TextBox9"))
         Assert.Equal("計算加總之內容", message(0))
-        Assert.Equal({"250", "80.5"}, message(1).Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries).OrderBy(Function(v) v))
+        Assert.Equal({"250", "80.5", "李大華"}, message(1).Split({vbNewLine}, StringSplitOptions.RemoveEmptyEntries).OrderBy(Function(v) v))
     End Sub
 
     <Fact>
@@ -209,12 +218,13 @@ Public Class Form1Tests
     <Theory>
     <InlineData("Button18", BackupC)>
     <InlineData("Button19", BackupD)>
-    Public Sub BackupUpdatesThenInsertsEveryRow(ByVal button As String, ByVal backup As String)
+    Public Sub BackupUpdatesTheRowsThereAndInsertsTheOthers(ByVal button As String, ByVal backup As String)
         Exec(backup, "insert into sheet1 values (1,20250101,'舊名','X',1,'現金',1)")
         Dim f = Open(Of Form1)()
-        Assert.Equal({"整批更新結果|共更新3筆資料", "整批新增結果|共增加3筆資料"}, Press(f, button))
-        Assert.Equal({"1|20260101|王小明|A123|120|現金|20260105", "1|20260101|王小明|A123|120|現金|20260105",
+        Assert.Equal({"整批更新結果|共更新3筆資料", "整批新增結果|共增加2筆資料"}, Press(f, button))
+        Assert.Equal({"1|20260101|王小明|A123|120|現金|20260105",
                       "2|20260202|李大華|B456|80.5|刷卡|99990909", "3|20260303|王小明|A123|250|現金|99990909"},
                      Rows(backup, "select * from sheet1 order by 編號"))
+        Assert.Equal(0, OpenHandles(backup))
     End Sub
 End Class
