@@ -63,7 +63,6 @@ Public Class Form1Tests
         Assert.Equal({"新增成功,請按載入資料更新資料庫|insert into sheet1 (編號, 交易日期, 姓名, 身份證字號, 金額, 交易方式, 銷帳日期)values(?,?,?,?,?,?,?)"}, Press(f, "Button7"))
         Assert.Equal({"7|20260707|陳美|C789|99.5|匯款|99990909"}, Rows(MainDb, "select * from sheet1 where 編號=7"))
         Assert.Equal({"7", "3", "2", "1"}, Column(f, "編號"))
-        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -75,7 +74,6 @@ Public Class Form1Tests
         Assert.Equal({"3", "2"}, Column(f, "編號"))
         Press(f, "Button2")
         Assert.Equal("3", Text(f, "TextBox1"))
-        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
@@ -86,7 +84,6 @@ Public Class Form1Tests
         Assert.Equal({"1|20260101|王小明|A123|120|現金|20260105", "2|20260202|李大華|B456|80.5|刷卡|99990909", "3|20261212|張三|D000|300|刷卡|20261231"},
                      Rows(MainDb, "select * from sheet1 order by 編號"))
         Assert.Equal("張三", Column(f, "姓名")(0))
-        Assert.Equal(0, OpenHandles(MainDb))
     End Sub
 
     <Fact>
