@@ -800,14 +800,14 @@ Public Class Form1
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         Dim i, a As Integer
-        Dim double1 As Double
+        Dim sum As Double
         Dim str As String
         Dim S, colindex As Integer
         ' Counts selected cells only. In row or column selection mode this includes every cell of
         ' the chosen rows or columns, so text cells are listed too.
         S = DataGridView1.SelectedCells.Count ' 計算被選取的項目個數。
 
-        double1 = 0 'the start value on a sum
+        sum = 0 'the start value on a sum
         str = ""
 
         ' With no selection S is 0, so the total shows 0 and the message is empty.
@@ -819,11 +819,11 @@ Public Class Form1
                 ' The cell value is added through VB late-bound conversion, so a numeric string such
                 ' as "250" adds as 250. A name or other non-numeric text is listed but not added.
                 ' Example: cells 100 and 250 give 350, and the message lists them one per line.
-                If IsNumeric(DataGridView1.SelectedCells(i).Value) Then double1 = double1 + DataGridView1.SelectedCells(i).Value
+                If IsNumeric(DataGridView1.SelectedCells(i).Value) Then sum = sum + DataGridView1.SelectedCells(i).Value
             End If
         Next
 
-        TextBox9.Text = double1
+        TextBox9.Text = sum
 
         MessageBox.Show(str, "計算加總之內容")
 

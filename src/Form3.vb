@@ -26,10 +26,10 @@ Public Class Form3
             ' number, and a text field is compared as a string. With the defaults 1 and 1000, 基本編號
             ' keeps the rows from 1 to 1000. For a single text value, put the same text in 起 and
             ' 迄.
-            Dim query1 = From reader In objDataSet.Tables("名稱")
-                       Where (reader.Field(Of Object)(strField) >= 起.Text) And (reader.Field(Of Object)(strField) <= 迄.Text)
-                       Order By reader.Field(Of Object)(排序欄位.Text)
-                       Select reader
+            Dim query1 = From row In objDataSet.Tables("名稱")
+                       Where (row.Field(Of Object)(strField) >= 起.Text) And (row.Field(Of Object)(strField) <= 迄.Text)
+                       Order By row.Field(Of Object)(排序欄位.Text)
+                       Select row
             ' AsDataView gives a view over the rows of objDataSet's table, and the grid binds to
             ' that view.
             DataGridView1.DataSource = query1.AsDataView
@@ -98,14 +98,14 @@ Public Class Form3
             ' The search field and the sort field must both name a column of this joined table.
             ' The prompt text "請選擇查詢欄位" is not a column, so Field throws and the Catch shows the
             ' message.
-            Dim query1 = From reader In objDataSet.Tables("名稱")
-                       Where (reader.Field(Of Object)(strField) >= 起.Text) And (reader.Field(Of Object)(strField) <= 迄.Text)
-                       Order By reader.Field(Of Object)(排序欄位.Text)
-                       Select reader
+            Dim query1 = From row In objDataSet.Tables("名稱")
+                       Where (row.Field(Of Object)(strField) >= 起.Text) And (row.Field(Of Object)(strField) <= 迄.Text)
+                       Order By row.Field(Of Object)(排序欄位.Text)
+                       Select row
             DataGridView1.DataSource = query1.AsDataView
             Dim strMsg As String = "結果如下(取出查詢內容)" & vbCrLf
             Dim Counter As Integer
-            Dim intResult As Double
+            Dim total As Double
             For Each rowSelected As DataRow In query1
                 strMsg = strMsg & rowSelected.Field(Of Object)("基本編號") & vbTab
                 strMsg = strMsg & rowSelected.Field(Of Object)("姓名") & vbTab
@@ -124,11 +124,11 @@ Public Class Form3
                 strMsg = strMsg & rowSelected.Field(Of Object)("地址") & vbCrLf
                 ' The total adds each 金額 value into a Double through late binding. For example,
                 ' rows of 120 and 80.5 give "200.5元 (共2筆)".
-                intResult += rowSelected.Field(Of Object)("金額")
+                total += rowSelected.Field(Of Object)("金額")
                 Counter = Counter + 1
             Next
             TextBox1.Text = strMsg
-            TextBox2.Text = CStr(intResult) & "元 (共" & CStr(Counter) & "筆)"
+            TextBox2.Text = CStr(total) & "元 (共" & CStr(Counter) & "筆)"
             DataGridView1.AutoResizeColumns()
             DataGridView1.RowsDefaultCellStyle.BackColor = Color.AliceBlue
             DataGridView1.AlternatingRowsDefaultCellStyle.BackColor = Color.Ivory

@@ -33,7 +33,7 @@ Public Class Form4
         Dim connection As OleDbConnection = Nothing
         Dim DataAdapter As OleDbDataAdapter = Nothing
         Dim DataSet As DataSet = Nothing
-        Dim RadioButtoncehck As String
+        Dim desc As String
         Try
 
             Dim connectionBuilder As New OleDbConnectionStringBuilder
@@ -50,12 +50,12 @@ Public Class Form4
             ' Anything but RadioButton1 checked gives DESC, including the first load when neither
             ' button is checked. Only ASC or DESC is ever appended to the SQL.
             If RadioButton1.Checked Then
-                RadioButtoncehck = "ASC"
+                desc = "ASC"
             Else
-                RadioButtoncehck = "DESC"
+                desc = "DESC"
             End If
 
-            selectSql = selectSql & " order by 編號 " + RadioButtoncehck
+            selectSql = selectSql & " order by 編號 " + desc
             '使用 SqlAdapter 與 DataSet 將資料放入記憶體中
             DataAdapter = New OleDbDataAdapter(selectSql, connection)
             DataSet = New DataSet
@@ -111,7 +111,7 @@ Public Class Form4
         Dim connection As OleDbConnection = Nothing
         Dim DataAdapter As OleDbDataAdapter = Nothing
         Dim DataSet As DataSet = Nothing
-        Dim RadioButtoncehck As String
+        Dim desc As String
         Try
 
             Dim connectionBuilder As New OleDbConnectionStringBuilder
@@ -124,12 +124,12 @@ Public Class Form4
 
 
             If RadioButton1.Checked Then
-                RadioButtoncehck = "ASC"
+                desc = "ASC"
             Else
-                RadioButtoncehck = "DESC"
+                desc = "DESC"
             End If
 
-            selectSql = selectSql & " order by 編號 " + RadioButtoncehck
+            selectSql = selectSql & " order by 編號 " + desc
             '使用 SqlAdapter 與 DataSet 將資料放入記憶體中
             DataAdapter = New OleDbDataAdapter(selectSql, connection)
             DataSet = New DataSet
@@ -265,15 +265,15 @@ Public Class Form4
             'Sql 查詢指令
             Dim selectSql2 As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
 
-            Dim RadioButtoncehck As String
+            Dim desc As String
             If RadioButton1.Checked Then
-                RadioButtoncehck = "ASC"
+                desc = "ASC"
             Else
-                RadioButtoncehck = "DESC"
+                desc = "DESC"
             End If
 
             ' Refills so the grid and bs show the row just written.
-            selectSql2 = selectSql2 & " order by 編號 " + RadioButtoncehck
+            selectSql2 = selectSql2 & " order by 編號 " + desc
             '使用 SqlAdapter 與 DataSet 將資料放入記憶體中
             DataAdapter = New OleDbDataAdapter(selectSql2, connection)
             DataSet = New DataSet
@@ -328,14 +328,14 @@ Public Class Form4
             'Sql 查詢指令
             Dim selectSql2 As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
 
-            Dim RadioButtoncehck As String
+            Dim desc As String
             If RadioButton1.Checked Then
-                RadioButtoncehck = "ASC"
+                desc = "ASC"
             Else
-                RadioButtoncehck = "DESC"
+                desc = "DESC"
             End If
 
-            selectSql2 = selectSql2 & " order by 編號 " + RadioButtoncehck
+            selectSql2 = selectSql2 & " order by 編號 " + desc
             '使用 SqlAdapter 與 DataSet 將資料放入記憶體中
             DataAdapter = New OleDbDataAdapter(selectSql2, connection)
             DataSet = New DataSet
@@ -373,7 +373,7 @@ Public Class Form4
 
 
             Dim selectSql As String = ""
-            Dim RadioButtoncehck As String = ""
+            Dim desc As String = ""
 
             selectSql = "update 名稱 set 姓名=?"
             selectSql = selectSql + ",身份證字號=?"
@@ -407,12 +407,12 @@ Public Class Form4
 
 
             If RadioButton1.Checked Then
-                RadioButtoncehck = "ASC"
+                desc = "ASC"
             Else
-                RadioButtoncehck = "DESC"
+                desc = "DESC"
             End If
 
-            selectSql2 = selectSql2 & " order by 編號 " + RadioButtoncehck
+            selectSql2 = selectSql2 & " order by 編號 " + desc
             '使用 SqlAdapter 與 DataSet 將資料放入記憶體中
             DataAdapter = New OleDbDataAdapter(selectSql2, connection)
             DataSet = New DataSet
@@ -667,7 +667,7 @@ Public Class Form4
         Dim connection As OleDbConnection = Nothing
         Dim DataAdapter As OleDbDataAdapter = Nothing
         Dim DataSet As DataSet = Nothing
-        Dim RadioButtoncehck As String
+        Dim desc As String
         Try
 
             Dim connectionBuilder As New OleDbConnectionStringBuilder
@@ -694,13 +694,13 @@ Public Class Form4
             selectSql = selectSql & " or 會員 Like ?"
 
             If RadioButton1.Checked Then
-                RadioButtoncehck = "ASC"
+                desc = "ASC"
             Else
-                RadioButtoncehck = "DESC"
+                desc = "DESC"
             End If
 
 
-            selectSql = selectSql & " order by 編號 " + RadioButtoncehck
+            selectSql = selectSql & " order by 編號 " + desc
             '使用 SqlAdapter 與 DataSet 將資料放入記憶體中
             DataAdapter = New OleDbDataAdapter(selectSql, connection)
             For j As Integer = 1 To 10
