@@ -11,7 +11,6 @@ Public Class Form1
     ''' pointing it at a new table: under Mono a position past the new table's end throws "list position".
     ''' </summary>
     Dim bs As New BindingSource
-    Dim bn As BindingNavigator
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         LoadData()
@@ -190,13 +189,6 @@ Public Class Form1
             dr1 = SqlCmd.ExecuteReader
             dr1.Close()
 
-            adp = Nothing
-            ds = Nothing
-
-            Dim cb As New OleDbConnectionStringBuilder
-            cb.Provider = "Microsoft.Jet.OLEDB.4.0"
-            cb.DataSource = "C:\便當\上慶客戶.mdb"
-
             Dim cmdstring As String = "Select 編號, 交易日期, 姓名, 身份證字號, 金額, 交易方式, 銷帳日期 From sheet1"
             If RadioButton1.Checked Then
                 desc = "ASC"
@@ -249,13 +241,6 @@ Public Class Form1
             SqlCmd.Parameters.AddWithValue("?", Val(TextBox1.Text.ToString()))
             dr1 = SqlCmd.ExecuteReader
             dr1.Close()
-
-            adp = Nothing
-            ds = Nothing
-
-            Dim cb As New OleDbConnectionStringBuilder
-            cb.Provider = "Microsoft.Jet.OLEDB.4.0"
-            cb.DataSource = "C:\便當\上慶客戶.mdb"
 
             Dim cmdstring As String = "Select 編號, 交易日期, 姓名, 身份證字號, 金額, 交易方式, 銷帳日期 From sheet1"
             If RadioButton1.Checked Then
@@ -320,13 +305,6 @@ Public Class Form1
             dr1 = SqlCmd.ExecuteReader
             dr1.Close()
 
-            adp = Nothing
-            ds = Nothing
-
-            Dim cb As New OleDbConnectionStringBuilder
-            cb.Provider = "Microsoft.Jet.OLEDB.4.0"
-            cb.DataSource = "C:\便當\上慶客戶.mdb"
-
             Dim cmdstring As String = "Select 編號, 交易日期, 姓名, 身份證字號, 金額, 交易方式, 銷帳日期 From sheet1"
             If RadioButton1.Checked Then
                 desc = "ASC"
@@ -381,7 +359,6 @@ Public Class Form1
 
         Dim conn As OleDbConnection = Nothing
         Try
-            Dim adp As OleDbDataAdapter = Nothing
             Dim connstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\便當\上慶客戶.mdb"
             conn = New OleDbConnection(connstring)
 
@@ -393,7 +370,7 @@ Public Class Form1
             Dim dr1 As OleDbDataReader
             ' The count is taken once. With an empty bs the loop body never runs and the message
             ' reports 0 rows.
-            a = Val(bs.Count)
+            a = bs.Count
             ' Rows are read through the bound text boxes, not from the table. Each MoveNext shifts
             ' bs, and the bindings refresh TextBox1..4 and TextBx9..11 before the next insert. The
             ' loop therefore covers exactly the rows bs holds, in its current order.
@@ -440,7 +417,6 @@ Public Class Form1
         Dim conn As OleDbConnection = Nothing
         Try
 
-            Dim adp As OleDbDataAdapter = Nothing
             Dim connstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\便當\上慶客戶.mdb"
             conn = New OleDbConnection(connstring)
 
@@ -468,7 +444,7 @@ Public Class Form1
                 ' Only rows whose 編號 matches a record currently in bs are deleted, so after a
                 ' search that is the search result, not the whole table. bs is not requeried
                 ' inside the loop, so all a records stay reachable.
-                a = Val(bs.Count)
+                a = bs.Count
                 bs.MoveFirst()
                 For i = 1 To a
 
@@ -512,7 +488,7 @@ Public Class Form1
             Dim a As Integer
             Dim sq As String
             Dim dr1 As OleDbDataReader
-            a = Val(bs.Count)
+            a = bs.Count
             bs.MoveFirst()
             For i = 1 To a
                 sq = ""
@@ -799,10 +775,10 @@ Public Class Form1
 
 
     Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
-        Dim i, a As Integer
+        Dim i As Integer
         Dim sum As Double
         Dim str As String
-        Dim S, colindex As Integer
+        Dim S As Integer
         ' Counts selected cells only. In row or column selection mode this includes every cell of
         ' the chosen rows or columns, so text cells are listed too.
         S = DataGridView1.SelectedCells.Count ' 計算被選取的項目個數。
@@ -812,8 +788,6 @@ Public Class Form1
 
         ' With no selection S is 0, so the total shows 0 and the message is empty.
         For i = 0 To S - 1
-            colindex = DataGridView1.SelectedCells(i).RowIndex
-            a = DataGridView1.SelectedCells(i).ColumnIndex
             If DataGridView1.SelectedCells(i).Value <> Nothing Then
                 str = str & DataGridView1.SelectedCells(i).Value.ToString + vbNewLine
                 ' The cell value is added through VB late-bound conversion, so a numeric string such
@@ -881,7 +855,6 @@ Public Class Form1
 
         Dim conn As OleDbConnection = Nothing
         Try
-            Dim adp As OleDbDataAdapter = Nothing
             ' The backup file needs a sheet1 table with the same seven columns, since both
             ' commands name them.
             Dim connstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\talreto\美蘭備份.mdb"
@@ -892,7 +865,7 @@ Public Class Form1
             Dim a As Integer
             Dim sqa As String
             Dim dr1a As OleDbDataReader
-            a = Val(bs.Count)
+            a = bs.Count
             ' Two passes run over the same bs rows. The first updates matching rows in the backup
             ' file, then the second inserts the rows it does not hold yet. Each pass restarts with
             ' MoveFirst.
@@ -928,7 +901,7 @@ Public Class Form1
             Dim dr1 As OleDbDataReader
             ' The count is read again from bs. It is the same as a, since nothing in the first
             ' pass changes bs.
-            b = Val(bs.Count)
+            b = bs.Count
             bs.MoveFirst()
             For j = 1 To b
 
@@ -975,7 +948,6 @@ Public Class Form1
 
         Dim conn As OleDbConnection = Nothing
         Try
-            Dim adp As OleDbDataAdapter = Nothing
             ' Same as Button18 except for the drive of the backup file.
             Dim connstring As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=d:\talreto\美蘭備份.mdb"
             conn = New OleDbConnection(connstring)
@@ -985,7 +957,7 @@ Public Class Form1
             Dim a As Integer
             Dim sqa As String
             Dim dr1a As OleDbDataReader
-            a = Val(bs.Count)
+            a = bs.Count
             bs.MoveFirst()
             For i = 1 To a
 
@@ -1016,7 +988,7 @@ Public Class Form1
             Dim c As Integer
             Dim sq As String
             Dim dr1 As OleDbDataReader
-            b = Val(bs.Count)
+            b = bs.Count
             bs.MoveFirst()
             For j = 1 To b
 

@@ -2,7 +2,6 @@ Imports System.Data.OleDb
 
 Public Class Form2
     Dim bs As New BindingSource
-    Dim bn As BindingNavigator
 
     Private Sub Form2_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         LoadData()
@@ -304,8 +303,6 @@ Public Class Form2
 
         Dim SelectedCount As Integer
         Dim indexer As Integer
-        Dim rowIndex As Integer = 0
-        Dim colIndex As Integer = 0
         SelectedCount = Me.DataGridView1.SelectedCells.Count
         Dim ValueSum As Double
         Dim ValueToolTip As String
@@ -316,9 +313,6 @@ Public Class Form2
         ' GetCellCount(Selected) leaves out. The order of the selected cells doesn't matter
         ' because only their sum is kept, for example 100 + 250 + an empty cell gives 350.
         For indexer = 0 To SelectedCount - 1
-            rowIndex = Me.DataGridView1.SelectedCells(indexer).RowIndex
-            colIndex = Me.DataGridView1.SelectedCells(indexer).ColumnIndex
-
             '判斷 DataGridView.SelectedCells.Value 欄位是否為空字串、NULL或DBNull
             If Me.DataGridView1.SelectedCells(indexer).Value <> Nothing Then
                 ValueToolTip += Me.DataGridView1.SelectedCells(indexer).Value.ToString & vbNewLine

@@ -7,7 +7,6 @@ Public Class Form4
     ''' Mono a position past the new table's end throws "list position".
     ''' </summary>
     Dim bs As New BindingSource
-    Dim bn As BindingNavigator
     ''' <summary>
     ''' Set by checkname and read right after it. Callers reset it to False after reporting a
     ''' duplicate.
@@ -259,9 +258,6 @@ Public Class Form4
             Dim DataAdapter As OleDbDataAdapter = Nothing
             Dim DataSet As DataSet = Nothing
 
-            Dim connectionBuilder As New OleDbConnectionStringBuilder
-            connectionBuilder.Provider = "Microsoft.Jet.OLEDB.4.0"
-            connectionBuilder.DataSource = "C:\便當\上慶客戶.mdb"
             'Sql 查詢指令
             Dim selectSql2 As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
 
@@ -322,9 +318,6 @@ Public Class Form4
             Dim DataAdapter As OleDbDataAdapter = Nothing
             Dim DataSet As DataSet = Nothing
 
-            Dim connectionBuilder As New OleDbConnectionStringBuilder
-            connectionBuilder.Provider = "Microsoft.Jet.OLEDB.4.0"
-            connectionBuilder.DataSource = "C:\便當\上慶客戶.mdb"
             'Sql 查詢指令
             Dim selectSql2 As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
 
@@ -399,9 +392,6 @@ Public Class Form4
             Dim DataAdapter As OleDbDataAdapter = Nothing
             Dim DataSet As DataSet = Nothing
 
-            Dim connectionBuilder As New OleDbConnectionStringBuilder
-            connectionBuilder.Provider = "Microsoft.Jet.OLEDB.4.0"
-            connectionBuilder.DataSource = "C:\便當\上慶客戶.mdb"
             'Sql 查詢指令
             Dim selectSql2 As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
 
@@ -491,7 +481,6 @@ Public Class Form4
         Dim connectiontext As String
 
         Try
-            Dim DataAdapter As OleDbDataAdapter = Nothing
             connectiontext = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\便當\上慶客戶.mdb"
             connection = New OleDbConnection(connectiontext)
             connection.Open()
@@ -500,7 +489,7 @@ Public Class Form4
             ' The count is taken once before the loop. Each pass reads the current row through the
             ' text boxes bound to bs, then moves on. For example, 3 rows are written from
             ' positions 0, 1 and 2. With 0 rows the loop never runs and the total says 0.
-            intbsrows = Val(bs.Count)
+            intbsrows = bs.Count
             bs.MoveFirst()
             Dim i As Integer
 
@@ -568,13 +557,12 @@ Public Class Form4
             End If
 
 
-            Dim DataAdapter As OleDbDataAdapter = Nothing
             connectiontext = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\便當\上慶客戶.mdb"
             connection = New OleDbConnection(connectiontext)
             connection.Open()
 
             Dim intbsrows As Integer
-            intbsrows = Val(bs.Count)
+            intbsrows = bs.Count
             bs.MoveFirst()
             Dim i As Integer
 
@@ -617,7 +605,7 @@ Public Class Form4
             connection.Open()
 
             Dim intbsrows As Integer
-            intbsrows = Val(bs.Count)
+            intbsrows = bs.Count
             bs.MoveFirst()
             Dim i As Integer
 
