@@ -1,4 +1,4 @@
-''' <summary>Jobs 1 to 15: Form1, the transactions of sheet1.</summary>
+''' <summary>Form1, the transactions of sheet1.</summary>
 Public Class Form1Tests
     Inherits FormTest
 

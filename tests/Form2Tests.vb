@@ -1,4 +1,4 @@
-''' <summary>Jobs 16 to 21: Form2, searches over both tables.</summary>
+''' <summary>Form2, searches over both tables.</summary>
 Public Class Form2Tests
     Inherits FormTest
 

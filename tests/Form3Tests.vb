@@ -1,4 +1,4 @@
-''' <summary>Jobs 22 to 26: Form3, range searches and the column chooser.</summary>
+''' <summary>Form3, range searches and the column chooser.</summary>
 Public Class Form3Tests
     Inherits FormTest
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 27 to 40: Form4, the members of 名稱.</summary>
+''' <summary>Form4, the members of 名稱.</summary>
 Public Class Form4Tests
     Inherits FormTest
 
