@@ -256,15 +256,15 @@ Public Class Form3
     End Sub
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
-        Dim strMSG As String
+        Dim columnName As String
         ' Items are selected one at a time, and the selection keeps growing. When the loop ends,
         ' every column named in ListBox2 has been hidden. Each name must be a grid column from the
         ' joined search.
         For i As Integer = 0 To ListBox2.Items.Count - 1 Step 1
             ListBox2.SetSelected(i, True)
             For Each lbx As Object In ListBox2.SelectedItems
-                strMSG = CStr(lbx)
-                DataGridView1.Columns(strMSG).Visible = False
+                columnName = CStr(lbx)
+                DataGridView1.Columns(columnName).Visible = False
             Next
         Next
     End Sub

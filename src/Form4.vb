@@ -235,10 +235,10 @@ Public Class Form4
             connection.Open()
 
 
-            Dim selectSql As String = ""
+            Dim sql As String = ""
 
-            selectSql = "insert into 名稱 (編號,姓名,身份證字號,生日,地址,電話一,電話二,大哥大,尺碼,會員編號,會員)"
-            selectSql = selectSql + "values(?,?,?,?,?,?,?,?,?,?,?)"
+            sql = "insert into 名稱 (編號,姓名,身份證字號,生日,地址,電話一,電話二,大哥大,尺碼,會員編號,會員)"
+            sql = sql + "values(?,?,?,?,?,?,?,?,?,?,?)"
 
             ' Runs before the insert. On a duplicate the flag is reset here, so the next call
             ' starts from False.
@@ -250,8 +250,8 @@ Public Class Form4
 
             End If
 
-            MessageBox.Show(selectSql, "新增成功,請按載入資料更新資料庫")
-            Dim command As New OleDbCommand(selectSql, connection)
+            MessageBox.Show(sql, "新增成功,請按載入資料更新資料庫")
+            Dim command As New OleDbCommand(sql, connection)
             AddInsertParameters(command)
             Dim dataReader As OleDbDataReader = command.ExecuteReader()
             dataReader.Close()
@@ -259,7 +259,7 @@ Public Class Form4
             Dim DataSet As DataSet = Nothing
 
             'Sql 查詢指令
-            Dim selectSql2 As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
+            Dim selectSql As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
 
             Dim desc As String
             If RadioButton1.Checked Then
@@ -269,9 +269,9 @@ Public Class Form4
             End If
 
             ' Refills so the grid and bs show the row just written.
-            selectSql2 = selectSql2 & " order by 編號 " + desc
+            selectSql = selectSql & " order by 編號 " + desc
             '使用 SqlAdapter 與 DataSet 將資料放入記憶體中
-            DataAdapter = New OleDbDataAdapter(selectSql2, connection)
+            DataAdapter = New OleDbDataAdapter(selectSql, connection)
             DataSet = New DataSet
             DataAdapter.Fill(DataSet, "名稱")
             '資料連繫到 Datagridview
@@ -304,12 +304,12 @@ Public Class Form4
             connection = New OleDbConnection(connectiontext)
             connection.Open()
 
-            Dim selectSql As String = ""
-            selectSql = "delete from 名稱 where 編號="
-            selectSql += "?"
+            Dim sql As String = ""
+            sql = "delete from 名稱 where 編號="
+            sql += "?"
 
-            MessageBox.Show(selectSql, "刪除成功,請按載入資料更新資料庫")
-            Dim command As New OleDbCommand(selectSql, connection)
+            MessageBox.Show(sql, "刪除成功,請按載入資料更新資料庫")
+            Dim command As New OleDbCommand(sql, connection)
             ' Deletes the row whose 編號 is in 編號1, that is the current bs row, not the row selected
             ' in the grid.
             command.Parameters.AddWithValue("?", 編號1.Text.ToString)
@@ -319,7 +319,7 @@ Public Class Form4
             Dim DataSet As DataSet = Nothing
 
             'Sql 查詢指令
-            Dim selectSql2 As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
+            Dim selectSql As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
 
             Dim desc As String
             If RadioButton1.Checked Then
@@ -328,9 +328,9 @@ Public Class Form4
                 desc = "DESC"
             End If
 
-            selectSql2 = selectSql2 & " order by 編號 " + desc
+            selectSql = selectSql & " order by 編號 " + desc
             '使用 SqlAdapter 與 DataSet 將資料放入記憶體中
-            DataAdapter = New OleDbDataAdapter(selectSql2, connection)
+            DataAdapter = New OleDbDataAdapter(selectSql, connection)
             DataSet = New DataSet
             DataAdapter.Fill(DataSet, "名稱")
             '資料連繫到 Datagridview
@@ -365,25 +365,25 @@ Public Class Form4
             connection.Open()
 
 
-            Dim selectSql As String = ""
+            Dim sql As String = ""
             Dim desc As String = ""
 
-            selectSql = "update 名稱 set 姓名=?"
-            selectSql = selectSql + ",身份證字號=?"
-            selectSql = selectSql + ",生日=?"
-            selectSql = selectSql + ",地址=?"
-            selectSql = selectSql + ",電話一=?"
-            selectSql = selectSql + ",電話二=?"
-            selectSql = selectSql + ",大哥大=?"
-            selectSql = selectSql + ",尺碼=?"
-            selectSql = selectSql + ",會員編號=?"
-            selectSql = selectSql + ",會員=?"
-            selectSql = selectSql + " where 編號="
-            selectSql += "?"
+            sql = "update 名稱 set 姓名=?"
+            sql = sql + ",身份證字號=?"
+            sql = sql + ",生日=?"
+            sql = sql + ",地址=?"
+            sql = sql + ",電話一=?"
+            sql = sql + ",電話二=?"
+            sql = sql + ",大哥大=?"
+            sql = sql + ",尺碼=?"
+            sql = sql + ",會員編號=?"
+            sql = sql + ",會員=?"
+            sql = sql + " where 編號="
+            sql += "?"
 
 
-            MessageBox.Show(selectSql, "更新成功,請按載入資料更新資料庫")
-            Dim command As New OleDbCommand(selectSql, connection)
+            MessageBox.Show(sql, "更新成功,請按載入資料更新資料庫")
+            Dim command As New OleDbCommand(sql, connection)
             ' The key comes from the hidden 編號2, so the current bs row is updated with whatever is
             ' typed in the other 2 boxes.
             AddUpdateParameters(command)
@@ -393,7 +393,7 @@ Public Class Form4
             Dim DataSet As DataSet = Nothing
 
             'Sql 查詢指令
-            Dim selectSql2 As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
+            Dim selectSql As String = "Select 編號, 姓名, 身份證字號, 生日, 電話一, 電話二, 大哥大,尺碼,會員編號,會員,地址 From 名稱"
 
 
             If RadioButton1.Checked Then
@@ -402,9 +402,9 @@ Public Class Form4
                 desc = "DESC"
             End If
 
-            selectSql2 = selectSql2 & " order by 編號 " + desc
+            selectSql = selectSql & " order by 編號 " + desc
             '使用 SqlAdapter 與 DataSet 將資料放入記憶體中
-            DataAdapter = New OleDbDataAdapter(selectSql2, connection)
+            DataAdapter = New OleDbDataAdapter(selectSql, connection)
             DataSet = New DataSet
             DataAdapter.Fill(DataSet, "名稱")
             '資料連繫到 Datagridview
@@ -495,10 +495,10 @@ Public Class Form4
 
             For i = 1 To intbsrows
 
-                Dim selectSql As String = ""
+                Dim sql As String = ""
 
-                selectSql = "insert into 名稱 (編號,姓名,身份證字號,生日,地址,電話一,電話二,大哥大,尺碼,會員編號,會員)"
-                selectSql = selectSql + "values(?,?,?,?,?,?,?,?,?,?,?)"
+                sql = "insert into 名稱 (編號,姓名,身份證字號,生日,地址,電話一,電話二,大哥大,尺碼,會員編號,會員)"
+                sql = sql + "values(?,?,?,?,?,?,?,?,?,?,?)"
 
                 ' checkname compares 姓名1 against names already in 名稱, so a row whose name is there
                 ' stops the batch, including a row loaded from this same table. Rows written
@@ -513,7 +513,7 @@ Public Class Form4
 
                 End If
 
-                Dim command As New OleDbCommand(selectSql, connection)
+                Dim command As New OleDbCommand(sql, connection)
                 AddInsertParameters(command)
                 Dim dataReader As OleDbDataReader = command.ExecuteReader()
                 dataReader.Close()
@@ -542,7 +542,7 @@ Public Class Form4
         '整批刪除
         Dim connection As OleDbConnection = Nothing
         Dim connectiontext As String
-        Dim selectSql As String = ""
+        Dim sql As String = ""
         Dim DeleteSecurity As Integer
         Try
             ' The InputBox text is converted to Integer. Empty input, Cancel or non-numeric text
@@ -570,11 +570,11 @@ Public Class Form4
             ' local table still holds these rows until a reload.
             For i = 1 To intbsrows
 
-                selectSql = ""
-                selectSql = "delete from 名稱 where 編號="
-                selectSql += "?"
+                sql = ""
+                sql = "delete from 名稱 where 編號="
+                sql += "?"
 
-                Dim command As New OleDbCommand(selectSql, connection)
+                Dim command As New OleDbCommand(sql, connection)
                 command.Parameters.AddWithValue("?", 編號1.Text.ToString)
                 Dim dataReader As OleDbDataReader = command.ExecuteReader()
                 dataReader.Close()
@@ -611,21 +611,21 @@ Public Class Form4
 
             For i = 1 To intbsrows
 
-                Dim selectSql As String = ""
-                selectSql = "update 名稱 set 姓名=?"
-                selectSql = selectSql + ",身份證字號=?"
-                selectSql = selectSql + ",生日=?"
-                selectSql = selectSql + ",地址=?"
-                selectSql = selectSql + ",電話一=?"
-                selectSql = selectSql + ",電話二=?"
-                selectSql = selectSql + ",大哥大=?"
-                selectSql = selectSql + ",尺碼=?"
-                selectSql = selectSql + ",會員編號=?"
-                selectSql = selectSql + ",會員=?"
-                selectSql = selectSql + " where 編號="
-                selectSql += "?"
+                Dim sql As String = ""
+                sql = "update 名稱 set 姓名=?"
+                sql = sql + ",身份證字號=?"
+                sql = sql + ",生日=?"
+                sql = sql + ",地址=?"
+                sql = sql + ",電話一=?"
+                sql = sql + ",電話二=?"
+                sql = sql + ",大哥大=?"
+                sql = sql + ",尺碼=?"
+                sql = sql + ",會員編號=?"
+                sql = sql + ",會員=?"
+                sql = sql + " where 編號="
+                sql += "?"
 
-                Dim command As New OleDbCommand(selectSql, connection)
+                Dim command As New OleDbCommand(sql, connection)
                 ' The 2 boxes are overwritten from the 1 boxes on every move, so each row is
                 ' written with its values as edited in the grid.
                 AddUpdateParameters(command)
